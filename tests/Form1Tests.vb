@@ -3,6 +3,12 @@ Imports Program = ウェブブラウザー四分割.My
 
 Public Class Form1Tests
 
+    Private Shared Sub AssertAllPanesVisible(ByVal form As Form1)
+        For Each pane As NBC In {form.WebBrowser1, form.WebBrowser2, form.WebBrowser3, form.WebBrowser4}
+            Assert.True(pane.Visible)
+        Next
+    End Sub
+
     <Fact>
     Public Sub LoadSplitsEachContainerInHalfAndShowsFourPanes()
         Using form As New Form1
@@ -10,9 +16,7 @@ Public Class Form1Tests
             Assert.Equal(CInt(form.SplitContainer3.Height / 2), form.SplitContainer3.SplitterDistance)
             Assert.Equal(CInt(form.SplitContainer2.Height / 2), form.SplitContainer2.SplitterDistance)
             Assert.Equal(CInt(form.SplitContainer1.Width / 2), form.SplitContainer1.SplitterDistance)
-            For Each pane As NBC In {form.WebBrowser1, form.WebBrowser2, form.WebBrowser3, form.WebBrowser4}
-                Assert.True(pane.Visible)
-            Next
+            AssertAllPanesVisible(form)
         End Using
     End Sub
 
@@ -39,9 +43,7 @@ Public Class Form1Tests
             form.分割ToolStripMenuItem.PerformClick()
             Assert.Same(form.SplitContainer2.Panel1, form.WebBrowser1.Parent)
             Assert.Same(form.SplitContainer3.Panel1, form.WebBrowser3.Parent)
-            For Each pane As NBC In {form.WebBrowser1, form.WebBrowser2, form.WebBrowser3, form.WebBrowser4}
-                Assert.True(pane.Visible)
-            Next
+            AssertAllPanesVisible(form)
         End Using
     End Sub
 
