@@ -69,8 +69,10 @@ Public Class Form1
 
 
         ' WebBrowser1 is moved onto the form before SplitContainer1 is hidden, because it would
-        ' otherwise be hidden along with the container.
+        ' otherwise be hidden along with the container. It is brought to the front so that it
+        ' fills the space below the menu, not the whole form behind it.
         WebBrowser1.Parent = Me
+        WebBrowser1.BringToFront()
         WebBrowser2.Visible = False
         WebBrowser3.Visible = False
         WebBrowser4.Visible = False

@@ -151,7 +151,12 @@ Public Class NBC
 
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom500.Click
-        Zooming(500)
+        Try
+            Zooming(500)
+        Catch ex As Exception
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            Module1.WriteLog(ex.Message)
+        End Try
     End Sub
     ''' <summary>
     ''' Sets the optical zoom as a percentage, so 50 means half size. It needs the page's ActiveX
@@ -166,24 +171,59 @@ Public Class NBC
     End Sub
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom400.Click
-        Zooming(400)
+        Try
+            Zooming(400)
+        Catch ex As Exception
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            Module1.WriteLog(ex.Message)
+        End Try
     End Sub
     Private Sub ToolStripMenuItem_zoom30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom30.Click
-        Zooming(30)
+        Try
+            Zooming(30)
+        Catch ex As Exception
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            Module1.WriteLog(ex.Message)
+        End Try
     End Sub
     Private Sub ToolStripMenuItem_zoom50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom50.Click
-        Zooming(50)
+        Try
+            Zooming(50)
+        Catch ex As Exception
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            Module1.WriteLog(ex.Message)
+        End Try
     End Sub
     Private Sub ToolStripMenuItem_zoom75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom75.Click
-        Zooming(75)
+        Try
+            Zooming(75)
+        Catch ex As Exception
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            Module1.WriteLog(ex.Message)
+        End Try
     End Sub
     Private Sub ToolStripMenuItem_zoom100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom100.Click
-        Zooming(100)
+        Try
+            Zooming(100)
+        Catch ex As Exception
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            Module1.WriteLog(ex.Message)
+        End Try
     End Sub
     Private Sub ToolStripMenuItem_zoom200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom200.Click
-        Zooming(200)
+        Try
+            Zooming(200)
+        Catch ex As Exception
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            Module1.WriteLog(ex.Message)
+        End Try
     End Sub
     Private Sub ToolStripMenuItem_zoom300_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom300.Click
-        Zooming(300)
+        Try
+            Zooming(300)
+        Catch ex As Exception
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            Module1.WriteLog(ex.Message)
+        End Try
     End Sub
 End Class

@@ -27,6 +27,7 @@ Public Class Form1Tests
 
             form.分割無しToolStripMenuItem.PerformClick()
             Assert.Same(form, form.WebBrowser1.Parent)
+            Assert.Equal(form.MenuStrip1.Bottom, form.WebBrowser1.Top)
             Assert.True(form.WebBrowser1.Visible)
             Assert.False(form.WebBrowser2.Visible)
             Assert.False(form.WebBrowser3.Visible)
@@ -44,6 +45,23 @@ Public Class Form1Tests
             Assert.Same(form.SplitContainer2.Panel1, form.WebBrowser1.Parent)
             Assert.Same(form.SplitContainer3.Panel1, form.WebBrowser3.Parent)
             AssertAllPanesVisible(form)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZoomBeforeAnyPageShowsTheErrorInsteadOfEscaping()
+        Dim dialog As Form = Nothing
+        Using form As New Form1, closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each open As Form In Application.OpenForms
+                                            If open.Modal Then dialog = open
+                                        Next
+                                        If dialog IsNot Nothing Then dialog.Close()
+                                    End Sub
+            form.Show()
+            closer.Start()
+            form.WebBrowser1.ToolStripMenuItem_zoom100.PerformClick()
+            Assert.NotNull(dialog)
         End Using
     End Sub
 
