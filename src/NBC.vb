@@ -151,12 +151,7 @@ Public Class NBC
 
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom500.Click
-        Try
-            Zooming(500)
-        Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
-            Module1.WriteLog(ex.Message)
-        End Try
+        MenuZooming(500)
     End Sub
     ''' <summary>
     ''' Sets the optical zoom as a percentage, so 50 means half size. It needs the page's ActiveX
@@ -170,60 +165,38 @@ Public Class NBC
         DirectCast(Me.WebBrowser1.ActiveXInstance, IWebBrowser2).ExecWB(OLECMDID.OLECMDID_OPTICAL_ZOOM, OLECMDEXECOPT.OLECMDEXECOPT_DODEFAULT, Zoom, Zoom2)
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom400.Click
+    ''' <summary>
+    ''' The zoom items call this, so a zoom that fails, as before any page has loaded, is shown and
+    ''' logged like every other handler's error.
+    ''' </summary>
+    Private Sub MenuZooming(ByVal zoompow As Integer)
         Try
-            Zooming(400)
+            Zooming(zoompow)
         Catch ex As Exception
             MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
             Module1.WriteLog(ex.Message)
         End Try
+    End Sub
+
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom400.Click
+        MenuZooming(400)
     End Sub
     Private Sub ToolStripMenuItem_zoom30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom30.Click
-        Try
-            Zooming(30)
-        Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
-            Module1.WriteLog(ex.Message)
-        End Try
+        MenuZooming(30)
     End Sub
     Private Sub ToolStripMenuItem_zoom50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom50.Click
-        Try
-            Zooming(50)
-        Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
-            Module1.WriteLog(ex.Message)
-        End Try
+        MenuZooming(50)
     End Sub
     Private Sub ToolStripMenuItem_zoom75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom75.Click
-        Try
-            Zooming(75)
-        Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
-            Module1.WriteLog(ex.Message)
-        End Try
+        MenuZooming(75)
     End Sub
     Private Sub ToolStripMenuItem_zoom100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom100.Click
-        Try
-            Zooming(100)
-        Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
-            Module1.WriteLog(ex.Message)
-        End Try
+        MenuZooming(100)
     End Sub
     Private Sub ToolStripMenuItem_zoom200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom200.Click
-        Try
-            Zooming(200)
-        Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
-            Module1.WriteLog(ex.Message)
-        End Try
+        MenuZooming(200)
     End Sub
     Private Sub ToolStripMenuItem_zoom300_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom300.Click
-        Try
-            Zooming(300)
-        Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
-            Module1.WriteLog(ex.Message)
-        End Try
+        MenuZooming(300)
     End Sub
 End Class
