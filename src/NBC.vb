@@ -1,14 +1,14 @@
 Imports SHDocVw
 Public Class NBC
     ''' <summary>
-    ''' Every handler catches all errors and shows them with the exclamation icon (style 48), then
+    ''' Every handler catches all errors and shows them with the exclamation icon, then
     ''' logs the message, so no error leaves the control.
     ''' </summary>
     Private Sub 戻るToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 戻るToolStripMenuItem.Click
         Try
             WebBrowser1.GoBack()
         Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, MsgBoxStyle.Exclamation)
             Module1.WriteLog(ex.Message)
         End Try
     End Sub
@@ -17,7 +17,7 @@ Public Class NBC
         Try
             WebBrowser1.GoForward()
         Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, MsgBoxStyle.Exclamation)
             Module1.WriteLog(ex.Message)
         End Try
     End Sub
@@ -26,7 +26,7 @@ Public Class NBC
         Try
             WebBrowser1.Refresh()
         Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, MsgBoxStyle.Exclamation)
             Module1.WriteLog(ex.Message)
         End Try
     End Sub
@@ -57,7 +57,7 @@ Public Class NBC
             susumeru(WebBrowser1)
             modoreru(WebBrowser1)
         Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, MsgBoxStyle.Exclamation)
             Module1.WriteLog(ex.Message)
         End Try
     End Sub
@@ -66,7 +66,7 @@ Public Class NBC
         Try
             Form1.Text = WebBrowser1.DocumentTitle
         Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, MsgBoxStyle.Exclamation)
             Module1.WriteLog(ex.Message)
         End Try
     End Sub
@@ -75,7 +75,7 @@ Public Class NBC
         Try
             WebBrowser1.Navigate(TextBox1.Text)
         Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, MsgBoxStyle.Exclamation)
             Module1.WriteLog(ex.Message)
         End Try
     End Sub
@@ -89,7 +89,7 @@ Public Class NBC
                     WebBrowser1.Navigate(TextBox1.Text)
             End Select
         Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, MsgBoxStyle.Exclamation)
             Module1.WriteLog(ex.Message)
         End Try
     End Sub
@@ -144,7 +144,7 @@ Public Class NBC
             susumeru(WebBrowser1)
             modoreru(WebBrowser1)
         Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, MsgBoxStyle.Exclamation)
             Module1.WriteLog(ex.Message)
         End Try
     End Sub
@@ -173,7 +173,7 @@ Public Class NBC
         Try
             Zooming(zoompow)
         Catch ex As Exception
-            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, 48)
+            MsgBox("エラーが出ました。製作者に連絡してください。" & vbCrLf & "メール：support@mail.example" & vbCrLf & "エラー詳細：" & ex.Message, MsgBoxStyle.Exclamation)
             Module1.WriteLog(ex.Message)
         End Try
     End Sub
