@@ -88,7 +88,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 分割無しToolStripMenuItem.Click
+    Private Sub 分割無しToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 分割無しToolStripMenuItem.Click
         Try
             bunkatunashi(sender, e)
         Catch exp As Exception
@@ -97,7 +97,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub 二分割ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 二分割ToolStripMenuItem.Click
+    Private Sub 二分割ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 二分割ToolStripMenuItem.Click
         Try
             bunkatu2(sender, e)
         Catch exp As Exception
@@ -107,7 +107,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub 四分割ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 分割ToolStripMenuItem.Click
+    Private Sub 四分割ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 分割ToolStripMenuItem.Click
         Try
             bunkatu4(sender, e)
         Catch exp As Exception

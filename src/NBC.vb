@@ -96,19 +96,19 @@ Public Class NBC
 
 
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 分割無しToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Form1.bunkatunashi(sender, e)
 
     End Sub
 
-    Private Sub 二分割ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 二分割ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Form1.bunkatu2(sender, e)
 
     End Sub
 
-    Private Sub 四分割ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 四分割ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Form1.bunkatu4(sender, e)
 
@@ -150,7 +150,7 @@ Public Class NBC
     End Sub
 
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom500.Click
+    Private Sub ToolStripMenuItem_zoom500_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom500.Click
         MenuZooming(500)
     End Sub
     ''' <summary>
@@ -178,7 +178,7 @@ Public Class NBC
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom400.Click
+    Private Sub ToolStripMenuItem_zoom400_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom400.Click
         MenuZooming(400)
     End Sub
     Private Sub ToolStripMenuItem_zoom30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem_zoom30.Click
