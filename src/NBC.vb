@@ -159,10 +159,7 @@ Public Class NBC
     ''' Missing stands for no output argument.
     ''' </summary>
     Private Sub Zooming(ByVal zoompow As Integer)
-        Dim Zoom As Object
-        Zoom = zoompow
-        Dim Zoom2 As Object = System.Type.Missing
-        DirectCast(Me.WebBrowser1.ActiveXInstance, IWebBrowser2).ExecWB(OLECMDID.OLECMDID_OPTICAL_ZOOM, OLECMDEXECOPT.OLECMDEXECOPT_DODEFAULT, Zoom, Zoom2)
+        DirectCast(Me.WebBrowser1.ActiveXInstance, IWebBrowser2).ExecWB(OLECMDID.OLECMDID_OPTICAL_ZOOM, OLECMDEXECOPT.OLECMDEXECOPT_DODEFAULT, zoompow, System.Type.Missing)
     End Sub
 
     ''' <summary>
